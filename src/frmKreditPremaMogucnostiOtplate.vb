@@ -1,0 +1,91 @@
+Partial Public Class frmKreditPremaMogucnostiOtplate
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+    End Sub
+
+    Private Sub mnuIzbornikRataKredita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIzbornikRataKredita.Click
+
+        Dim frmFormaMjesecnaRata As New frmMjesecnaRataKredita
+        frmFormaMjesecnaRata.Show()
+
+    End Sub
+
+    Private Sub mnuIzbornikMogucnostOtplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIzbornikMogucnostOtplate.Click
+
+        Dim frmFormaMogucnostOtplate As New frmKreditPremaMogucnostiOtplate
+        frmFormaMogucnostOtplate.Show()
+
+    End Sub
+
+
+    Private Sub mnuIzbornikIzlaz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIzbornikIzlaz.Click
+
+        Application.Exit()
+
+    End Sub
+
+    Private Sub mnuInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInfo.Click
+
+        Dim frmFormaInfo As New frmInfo
+        frmFormaInfo.Show()
+
+    End Sub
+
+Private Sub btnIzracunajMjesecnuRatu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIzracunajMjesecnuRatu.Click
+
+    Dim dMjeseci As Double
+    Dim sFormatPrikaziIznos As String = "###,###,##0.00"
+    Dim dMjesecnaRata As Double
+    Dim dKamata As Double
+    Dim dDospjelaGlavnica As Double
+    Dim sGreskaUproracunu As String = "Sve OK"
+
+    Try
+        ' Annual percent becomes a monthly fraction, e.g. 7,8 gives 0,078 / 12 = 0,0065.
+        dKamata = CDbl(txtKamata.Text) / 100 / 12
+        dMjeseci = CDbl(txtRokOtplate.Text)
+        dMjesecnaRata = CDbl(txtMjesecnaRata.Text)
+        ' A positive instalment makes PV return a negative amount; type 0 means each payment falls
+        ' at the end of its month.
+        dDospjelaGlavnica = PV(dKamata, dMjeseci, dMjesecnaRata, 0, 0)
+        lblOdobrenKredit.Text = Format(dDospjelaGlavnica, sFormatPrikaziIznos)
+        ' The instalment is rounded to two decimals before multiplying, e.g. 400 over 240 months
+        ' gives 96.000,00 in magnitude.
+        lblUkupanKreditZaVratiti.Text = Format(CDbl(Format(dMjesecnaRata, sFormatPrikaziIznos)) * dMjeseci * -1, sFormatPrikaziIznos)
+    Catch ex As Exception
+        ' Replacing the marker text makes the check below show this heading.
+        sGreskaUProracunu = "Slijedeće vrijednosti nisu upisane kao brojevi: " & vbCrLf & vbCrLf
+    End Try
+
+    ' Each field is parsed again on its own so the message names every non-numeric one.
+    Try
+        dMjesecnaRata = CDbl(txtMjesecnaRata.Text)
+    Catch ex As Exception
+        sGreskaUproracunu += "• mjesečna rata" & vbCrLf
+    End Try
+
+    Try
+        dKamata = CDbl(txtKamata.Text) / 100 / 12
+    Catch ex As Exception
+        sGreskaUproracunu += "• kamata" & vbCrLf
+    End Try
+
+    Try
+        dMjeseci = CDbl(txtRokOtplate.Text)
+    Catch ex As Exception
+        sGreskaUProracunu += "• mjeseci"
+    End Try
+
+    If sGreskaUProracunu <> "Sve OK" Then
+        MsgBox(sGreskaUProracunu, 16, "Greška u proračunu!")
+    End If
+
+End Sub
+
+End Class
