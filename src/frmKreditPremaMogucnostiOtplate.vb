@@ -51,13 +51,13 @@ Private Sub btnIzracunajMjesecnuRatu_Click(ByVal sender As System.Object, ByVal 
         dKamata = CDbl(txtKamata.Text) / 100 / 12
         dMjeseci = CDbl(txtRokOtplate.Text)
         dMjesecnaRata = CDbl(txtMjesecnaRata.Text)
-        ' A positive instalment makes PV return a negative amount; type 0 means each payment falls
-        ' at the end of its month.
-        dDospjelaGlavnica = PV(dKamata, dMjeseci, dMjesecnaRata, 0, 0)
+        ' The instalment is money paid out, so it goes in with a minus sign and PV returns the loan
+        ' as a positive amount; type 0 means each payment falls at the end of its month.
+        dDospjelaGlavnica = PV(dKamata, dMjeseci, -dMjesecnaRata, 0, 0)
         lblOdobrenKredit.Text = Format(dDospjelaGlavnica, sFormatPrikaziIznos)
         ' The instalment is rounded to two decimals before multiplying, e.g. 400 over 240 months
-        ' gives 96.000,00 in magnitude.
-        lblUkupanKreditZaVratiti.Text = Format(CDbl(Format(dMjesecnaRata, sFormatPrikaziIznos)) * dMjeseci * -1, sFormatPrikaziIznos)
+        ' gives 96.000,00.
+        lblUkupanKreditZaVratiti.Text = Format(CDbl(Format(dMjesecnaRata, sFormatPrikaziIznos)) * dMjeseci, sFormatPrikaziIznos)
     Catch ex As Exception
         ' Replacing the marker text makes the check below show this heading.
         sGreskaUProracunu = "Slijedeće vrijednosti nisu upisane kao brojevi: " & vbCrLf & vbCrLf

@@ -32,12 +32,19 @@ Public Class frmMjesecnaRataKredita
             BrojMjeseca = CDbl(txtRokOtplate.Text)
             IznosKredita = CDbl(txtIznosKredita.Text)
             ''Izvršavanje proračuna
-            MjesecnaRata = Pmt(MjesecnaKamata, BrojMjeseca, IznosKredita, 0, DueDate.EndOfPeriod)
+            ' The loan is money received, so it goes in with a minus sign and the instalment comes
+            ' out positive.
+            MjesecnaRata = Pmt(MjesecnaKamata, BrojMjeseca, -IznosKredita, 0, DueDate.EndOfPeriod)
             ''Ispis rezultata u Label
             lblMjesecnaRata.Text = Format(MjesecnaRata, fp)
             ' The total uses the installment already rounded to two decimals, so it equals the
             ' shown installment times the months, e.g. 470.12 × 240 = 112828.80.
             lblUkupanKreditZaVratiti.Text = Format(CDbl(Format(MjesecnaRata, fp)) * BrojMjeseca, fp)
+        Catch ex As ArgumentException
+            ' Pmt refuses a term of zero months; the results of earlier inputs no longer hold.
+            lblMjesecnaRata.Text = ""
+            lblUkupanKreditZaVratiti.Text = ""
+            Nastavak = "Rok otplate mora biti veći od 0 mjeseci."
         Catch ex As Exception
             ' This replaces "Sve OK"; the checks below then append the name of each field that
             ' fails to convert.

@@ -58,8 +58,8 @@ Public Class ProzoriTests
         prozor.txtKamata.Text = "7,8"
         prozor.txtRokOtplate.Text = "240"
         Assert.Null(Klikni(prozor.btnIzracunajMjesecnuRatu))
-        Assert.Equal("-469,70", prozor.lblMjesecnaRata.Text)
-        Assert.Equal("-112.728,00", prozor.lblUkupanKreditZaVratiti.Text)
+        Assert.Equal("469,70", prozor.lblMjesecnaRata.Text)
+        Assert.Equal("112.728,00", prozor.lblUkupanKreditZaVratiti.Text)
     End Sub
 
     <Fact>
@@ -70,8 +70,8 @@ Public Class ProzoriTests
         prozor.txtKamata.Text = "7,8"
         prozor.txtRokOtplate.Text = "240"
         Assert.Null(Klikni(prozor.btnIzracunajMjesecnuRatu))
-        Assert.Equal("-48.541,57", prozor.lblOdobrenKredit.Text)
-        Assert.Equal("-96.000,00", prozor.lblUkupanKreditZaVratiti.Text)
+        Assert.Equal("48.541,57", prozor.lblOdobrenKredit.Text)
+        Assert.Equal("96.000,00", prozor.lblUkupanKreditZaVratiti.Text)
     End Sub
 
     <Fact>
