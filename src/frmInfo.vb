@@ -16,13 +16,13 @@ Public Class frmInfo
 #Region "Izbornik"
     Private Sub mnuIzbornikRataKredita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIzbornikRataKredita.Click
         ' Shown modeless, so each click adds another calculator window.
-        Dim frmNovRaun As New frmMjesecnaRataKredita
-        frmNovRaun.Show()
+        Dim frmFormaMjesecnaRata As New frmMjesecnaRataKredita
+        frmFormaMjesecnaRata.Show()
     End Sub
 
     Private Sub mnuIzbornikMogucnostOtplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIzbornikMogucnostOtplate.Click
-        Dim frmBrisiRaun As New frmKreditPremaMogucnostiOtplate
-        frmBrisiRaun.Show()
+        Dim frmFormaMogucnostOtplate As New frmKreditPremaMogucnostiOtplate
+        frmFormaMogucnostOtplate.Show()
     End Sub
 
     Private Sub mnuIzbornikIzlaz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIzbornikIzlaz.Click
@@ -34,8 +34,8 @@ Public Class frmInfo
 #Region "O Programu"
     Private Sub mnuInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInfo.Click
         ' Opens a new, separate instance of this window on each click, and this one stays open.
-        Dim frmInfo As New frmInfo
-        frmInfo.Show()
+        Dim frmFormaInfo As New frmInfo
+        frmFormaInfo.Show()
     End Sub
 
     Private Sub lblReklamabriveNia_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
