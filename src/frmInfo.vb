@@ -38,7 +38,7 @@ Public Class frmInfo
         frmFormaInfo.Show()
     End Sub
 
-    Private Sub lblReklamabriveNia_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblReklamaBrivenia_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
 

@@ -16,7 +16,7 @@ Partial Public Class frmPocetna
     Friend WithEvents mnuIzbornikRataKredita As System.Windows.Forms.MenuItem
     Friend WithEvents mnuInfo As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGlavni As System.Windows.Forms.MainMenu
-    Friend WithEvents lblReklamabriveNia As System.Windows.Forms.Label
+    Friend WithEvents lblReklamaBrivenia As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents rbtMjesecnaRata As System.Windows.Forms.RadioButton
 
@@ -34,7 +34,7 @@ Partial Public Class frmPocetna
         Me.MenuItem2 = New System.Windows.Forms.MenuItem
         Me.mnuOProgramu = New System.Windows.Forms.MenuItem
         Me.mnuInfo = New System.Windows.Forms.MenuItem
-        Me.lblReklamabriveNia = New System.Windows.Forms.Label
+        Me.lblReklamaBrivenia = New System.Windows.Forms.Label
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.rbtKreditPremaMogucnostiOtplate = New System.Windows.Forms.RadioButton
         Me.rbtMjesecnaRata = New System.Windows.Forms.RadioButton
@@ -55,12 +55,12 @@ Partial Public Class frmPocetna
         Me.mnuOProgramu.MenuItems.Add(Me.mnuInfo)
         Me.mnuOProgramu.Text = "O programu"
         Me.mnuInfo.Text = "Info"
-        Me.lblReklamabriveNia.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular)
-        Me.lblReklamabriveNia.ForeColor = System.Drawing.Color.Navy
-        Me.lblReklamabriveNia.Location = New System.Drawing.Point(24, 224)
-        Me.lblReklamabriveNia.Size = New System.Drawing.Size(192, 32)
-        Me.lblReklamabriveNia.Text = "www.brivenia.hr"
-        Me.lblReklamabriveNia.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblReklamaBrivenia.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular)
+        Me.lblReklamaBrivenia.ForeColor = System.Drawing.Color.Navy
+        Me.lblReklamaBrivenia.Location = New System.Drawing.Point(24, 224)
+        Me.lblReklamaBrivenia.Size = New System.Drawing.Size(192, 32)
+        Me.lblReklamaBrivenia.Text = "www.brivenia.hr"
+        Me.lblReklamaBrivenia.TextAlign = System.Drawing.ContentAlignment.TopRight
         Me.Panel1.BackColor = System.Drawing.Color.Gainsboro
         Me.Panel1.Controls.Add(Me.rbtKreditPremaMogucnostiOtplate)
         Me.Panel1.Controls.Add(Me.rbtMjesecnaRata)
@@ -82,7 +82,7 @@ Partial Public Class frmPocetna
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Controls.Add(Me.btnPotvrdiVrstuIzracuna)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.lblReklamabriveNia)
+        Me.Controls.Add(Me.lblReklamaBrivenia)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Menu = Me.mnuGlavni
         Me.Text = "Kalkulacija"
