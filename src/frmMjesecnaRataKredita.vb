@@ -13,7 +13,7 @@ Public Class frmMjesecnaRataKredita
     Private Sub btnIzracunajMjesecnuRatu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIzracunajMjesecnuRatu.Click
 
         'Deklariranje varijabli rezultata
-        Dim MjesecnaRata, UkupanKreditZaVratiti As Double
+        Dim MjesecnaRata As Double
 
         'Deklariranje formata
         Dim fp As String = "###,###,##0.00"
