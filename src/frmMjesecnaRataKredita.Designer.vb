@@ -14,8 +14,8 @@ Partial Class frmMjesecnaRataKredita
     Friend WithEvents lblOpisMjesecnaRata As System.Windows.Forms.Label
     Friend WithEvents lblOpisUkupanKreditZaVratiti As System.Windows.Forms.Label
     Friend WithEvents lblOpisIznosKredita As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblOpisKamata As System.Windows.Forms.Label
+    Friend WithEvents lblOpisRokOtplate As System.Windows.Forms.Label
     Friend WithEvents lblNprIznosKredita As System.Windows.Forms.Label
     Friend WithEvents lblNprKamataPostotak As System.Windows.Forms.Label
     Friend WithEvents lblNprBrojMjeseciZaOtplatu As System.Windows.Forms.Label
@@ -39,8 +39,8 @@ Partial Class frmMjesecnaRataKredita
         Me.lblOpisMjesecnaRata = New System.Windows.Forms.Label()
         Me.lblOpisUkupanKreditZaVratiti = New System.Windows.Forms.Label()
         Me.lblOpisIznosKredita = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lblOpisKamata = New System.Windows.Forms.Label()
+        Me.lblOpisRokOtplate = New System.Windows.Forms.Label()
         Me.lblNprIznosKredita = New System.Windows.Forms.Label()
         Me.lblNprKamataPostotak = New System.Windows.Forms.Label()
         Me.lblNprBrojMjeseciZaOtplatu = New System.Windows.Forms.Label()
@@ -119,19 +119,19 @@ Partial Class frmMjesecnaRataKredita
         Me.lblOpisIznosKredita.Size = New System.Drawing.Size(200, 20)
         Me.lblOpisIznosKredita.Text = "Iznos kredita koji želite posuditi:"
         '
-        'Label1
+        'lblOpisKamata
         '
-        Me.Label1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular)
-        Me.Label1.Location = New System.Drawing.Point(8, 64)
-        Me.Label1.Size = New System.Drawing.Size(216, 20)
-        Me.Label1.Text = "Kamata (upisuje se broj bez %):"
+        Me.lblOpisKamata.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular)
+        Me.lblOpisKamata.Location = New System.Drawing.Point(8, 64)
+        Me.lblOpisKamata.Size = New System.Drawing.Size(216, 20)
+        Me.lblOpisKamata.Text = "Kamata (upisuje se broj bez %):"
         '
-        'Label2
+        'lblOpisRokOtplate
         '
-        Me.Label2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular)
-        Me.Label2.Location = New System.Drawing.Point(8, 120)
-        Me.Label2.Size = New System.Drawing.Size(216, 20)
-        Me.Label2.Text = "Rok otplate u mjesecima (1 g. = 12 mj.) :"
+        Me.lblOpisRokOtplate.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular)
+        Me.lblOpisRokOtplate.Location = New System.Drawing.Point(8, 120)
+        Me.lblOpisRokOtplate.Size = New System.Drawing.Size(216, 20)
+        Me.lblOpisRokOtplate.Text = "Rok otplate u mjesecima (1 g. = 12 mj.) :"
         '
         'lblNprIznosKredita
         '
@@ -202,8 +202,8 @@ Partial Class frmMjesecnaRataKredita
         Me.Controls.Add(Me.lblNprBrojMjeseciZaOtplatu)
         Me.Controls.Add(Me.lblNprKamataPostotak)
         Me.Controls.Add(Me.lblNprIznosKredita)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblOpisRokOtplate)
+        Me.Controls.Add(Me.lblOpisKamata)
         Me.Controls.Add(Me.lblOpisIznosKredita)
         Me.Controls.Add(Me.lblOpisUkupanKreditZaVratiti)
         Me.Controls.Add(Me.lblOpisMjesecnaRata)
