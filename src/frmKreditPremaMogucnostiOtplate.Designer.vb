@@ -21,9 +21,9 @@ Partial Public Class frmKreditPremaMogucnostiOtplate
     Friend WithEvents mnuCrta As System.Windows.Forms.MenuItem
     Friend WithEvents lblOpisUkupanKreditZaVratiti As System.Windows.Forms.Label
     Friend WithEvents mnuIzbornikRataKredita As System.Windows.Forms.MenuItem
-    Friend WithEvents lblOpisIznosKredita As System.Windows.Forms.Label
+    Friend WithEvents lblOpisOdobrenKredit As System.Windows.Forms.Label
     Friend WithEvents mnuIzbornikMogucnostOtplate As System.Windows.Forms.MenuItem
-    Friend WithEvents btnIzracunajMjesecnuRatu As System.Windows.Forms.Button
+    Friend WithEvents btnIzracunajOdobrenKredit As System.Windows.Forms.Button
     Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents txtKamata As System.Windows.Forms.TextBox
     Friend WithEvents lblUkupanKreditZaVratiti As System.Windows.Forms.Label
@@ -51,8 +51,8 @@ Partial Public Class frmKreditPremaMogucnostiOtplate
         Me.lblOpisKamata = New System.Windows.Forms.Label()
         Me.lblOpisRataKredita = New System.Windows.Forms.Label()
         Me.lblOpisUkupanKreditZaVratiti = New System.Windows.Forms.Label()
-        Me.lblOpisIznosKredita = New System.Windows.Forms.Label()
-        Me.btnIzracunajMjesecnuRatu = New System.Windows.Forms.Button()
+        Me.lblOpisOdobrenKredit = New System.Windows.Forms.Label()
+        Me.btnIzracunajOdobrenKredit = New System.Windows.Forms.Button()
         Me.lblUkupanKreditZaVratiti = New System.Windows.Forms.Label()
         Me.lblOdobrenKredit = New System.Windows.Forms.Label()
         Me.txtRokOtplate = New System.Windows.Forms.TextBox()
@@ -151,19 +151,19 @@ Partial Public Class frmKreditPremaMogucnostiOtplate
         Me.lblOpisUkupanKreditZaVratiti.Size = New System.Drawing.Size(112, 20)
         Me.lblOpisUkupanKreditZaVratiti.Text = "Ukupno za vratiti:"
         '
-        'lblOpisIznosKredita
+        'lblOpisOdobrenKredit
         '
-        Me.lblOpisIznosKredita.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular)
-        Me.lblOpisIznosKredita.Location = New System.Drawing.Point(8, 184)
-        Me.lblOpisIznosKredita.Size = New System.Drawing.Size(104, 20)
-        Me.lblOpisIznosKredita.Text = "Odobren kredit:"
+        Me.lblOpisOdobrenKredit.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular)
+        Me.lblOpisOdobrenKredit.Location = New System.Drawing.Point(8, 184)
+        Me.lblOpisOdobrenKredit.Size = New System.Drawing.Size(104, 20)
+        Me.lblOpisOdobrenKredit.Text = "Odobren kredit:"
         '
-        'btnIzracunajMjesecnuRatu
+        'btnIzracunajOdobrenKredit
         '
-        Me.btnIzracunajMjesecnuRatu.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.btnIzracunajMjesecnuRatu.Location = New System.Drawing.Point(72, 240)
-        Me.btnIzracunajMjesecnuRatu.Size = New System.Drawing.Size(96, 24)
-        Me.btnIzracunajMjesecnuRatu.Text = "Izračunaj"
+        Me.btnIzracunajOdobrenKredit.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.btnIzracunajOdobrenKredit.Location = New System.Drawing.Point(72, 240)
+        Me.btnIzracunajOdobrenKredit.Size = New System.Drawing.Size(96, 24)
+        Me.btnIzracunajOdobrenKredit.Text = "Izračunaj"
         '
         'lblUkupanKreditZaVratiti
         '
@@ -211,8 +211,8 @@ Partial Public Class frmKreditPremaMogucnostiOtplate
         Me.Controls.Add(Me.lblOpisKamata)
         Me.Controls.Add(Me.lblOpisRataKredita)
         Me.Controls.Add(Me.lblOpisUkupanKreditZaVratiti)
-        Me.Controls.Add(Me.lblOpisIznosKredita)
-        Me.Controls.Add(Me.btnIzracunajMjesecnuRatu)
+        Me.Controls.Add(Me.lblOpisOdobrenKredit)
+        Me.Controls.Add(Me.btnIzracunajOdobrenKredit)
         Me.Controls.Add(Me.lblUkupanKreditZaVratiti)
         Me.Controls.Add(Me.lblOdobrenKredit)
         Me.Controls.Add(Me.txtRokOtplate)

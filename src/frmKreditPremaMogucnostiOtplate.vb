@@ -37,7 +37,7 @@ Partial Public Class frmKreditPremaMogucnostiOtplate
 
     End Sub
 
-Private Sub btnIzracunajMjesecnuRatu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIzracunajMjesecnuRatu.Click
+Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIzracunajOdobrenKredit.Click
 
     Dim dMjeseci As Double
     Dim sFormatPrikaziIznos As String = "###,###,##0.00"

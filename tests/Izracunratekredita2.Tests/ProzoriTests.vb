@@ -69,7 +69,7 @@ Public Class ProzoriTests
         prozor.txtMjesecnaRata.Text = "400"
         prozor.txtKamata.Text = "7,8"
         prozor.txtRokOtplate.Text = "240"
-        Assert.Null(Klikni(prozor.btnIzracunajMjesecnuRatu))
+        Assert.Null(Klikni(prozor.btnIzracunajOdobrenKredit))
         Assert.Equal("48.541,57", prozor.lblOdobrenKredit.Text)
         Assert.Equal("96.000,00", prozor.lblUkupanKreditZaVratiti.Text)
     End Sub
@@ -90,7 +90,7 @@ Public Class ProzoriTests
         otplata.txtMjesecnaRata.Text = "400"
         otplata.txtKamata.Text = "7,8"
         otplata.txtRokOtplate.Text = "dvadeset"
-        Assert.Equal("Greška u proračunu!", Klikni(otplata.btnIzracunajMjesecnuRatu))
+        Assert.Equal("Greška u proračunu!", Klikni(otplata.btnIzracunajOdobrenKredit))
         Assert.Equal("", otplata.lblOdobrenKredit.Text)
         Assert.Equal("", otplata.lblUkupanKreditZaVratiti.Text)
     End Sub
