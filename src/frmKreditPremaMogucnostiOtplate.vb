@@ -43,7 +43,7 @@ Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal
     Dim sFormatPrikaziIznos As String = "###,###,##0.00"
     Dim dMjesecnaRata As Double
     Dim dKamata As Double
-    Dim dDospjelaGlavnica As Double
+    Dim dOdobrenKredit As Double
     Dim sGreskaUproracunu As String = "Sve OK"
 
     Try
@@ -53,8 +53,8 @@ Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal
         dMjesecnaRata = CDbl(txtMjesecnaRata.Text)
         ' The instalment is money paid out, so it goes in with a minus sign and PV returns the loan
         ' as a positive amount; type 0 means each payment falls at the end of its month.
-        dDospjelaGlavnica = PV(dKamata, dMjeseci, -dMjesecnaRata, 0, 0)
-        lblOdobrenKredit.Text = Format(dDospjelaGlavnica, sFormatPrikaziIznos)
+        dOdobrenKredit = PV(dKamata, dMjeseci, -dMjesecnaRata, 0, 0)
+        lblOdobrenKredit.Text = Format(dOdobrenKredit, sFormatPrikaziIznos)
         ' The instalment is rounded to two decimals before multiplying, e.g. 400 over 240 months
         ' gives 96.000,00.
         lblUkupanKreditZaVratiti.Text = Format(CDbl(Format(dMjesecnaRata, sFormatPrikaziIznos)) * dMjeseci, sFormatPrikaziIznos)
