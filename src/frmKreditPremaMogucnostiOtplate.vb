@@ -44,7 +44,7 @@ Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal
     Dim dMjesecnaRata As Double
     Dim dKamata As Double
     Dim dOdobrenKredit As Double
-    Dim sGreskaUproracunu As String = "Sve OK"
+    Dim sGreskaUProracunu As String = "Sve OK"
 
     Try
         ' Annual percent becomes a monthly fraction, e.g. 7,8 gives 0,078 / 12 = 0,0065.
@@ -67,13 +67,13 @@ Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal
     Try
         dMjesecnaRata = CDbl(txtMjesecnaRata.Text)
     Catch ex As Exception
-        sGreskaUproracunu += "• mjesečna rata" & vbCrLf
+        sGreskaUProracunu += "• mjesečna rata" & vbCrLf
     End Try
 
     Try
         dKamata = CDbl(txtKamata.Text) / 100 / 12
     Catch ex As Exception
-        sGreskaUproracunu += "• kamata" & vbCrLf
+        sGreskaUProracunu += "• kamata" & vbCrLf
     End Try
 
     Try
