@@ -52,8 +52,8 @@ Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal
         dMjeseci = CDbl(txtRokOtplate.Text)
         dMjesecnaRata = CDbl(txtMjesecnaRata.Text)
         ' The instalment is money paid out, so it goes in with a minus sign and PV returns the loan
-        ' as a positive amount; type 0 means each payment falls at the end of its month.
-        dOdobrenKredit = PV(dKamata, dMjeseci, -dMjesecnaRata, 0, 0)
+        ' as a positive amount; each payment falls at the end of its month.
+        dOdobrenKredit = PV(dKamata, dMjeseci, -dMjesecnaRata, 0, DueDate.EndOfPeriod)
         lblOdobrenKredit.Text = Format(dOdobrenKredit, sFormatPrikaziIznos)
         ' The instalment is rounded to two decimals before multiplying, e.g. 400 over 240 months
         ' gives 96.000,00.
@@ -83,7 +83,7 @@ Private Sub btnIzracunajOdobrenKredit_Click(ByVal sender As System.Object, ByVal
     End Try
 
     If sGreskaUProracunu <> "Sve OK" Then
-        MsgBox(sGreskaUProracunu, 16, "Greška u proračunu!")
+        MsgBox(sGreskaUProracunu, MsgBoxStyle.OKOnly + MsgBoxStyle.Critical, "Greška u proračunu!")
     End If
 
 End Sub
